@@ -1,0 +1,93 @@
+Imports System.IO.Ports
+Imports System.Net.Sockets
+
+Partial Public Class frmIMxM
+    Inherits System.Windows.Forms.Form
+
+#Region "Form Controls"
+
+    ''' <summary>
+    ''' Each control is a Friend WithEvents field. A method can therefore subscribe to its events
+    ''' with a Handles clause. Assigning a different control to the field unhooks those handlers
+    ''' from the old control and hooks them to the new one. Setting the field to Nothing leaves the
+    ''' handlers attached to no control.
+    ''' </summary>
+    Friend WithEvents txtTempAlertLeaveTime As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents txtTempAlertEnterTime As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents txtTempHysteresis As System.Windows.Forms.TextBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents txtTempHighLevel As System.Windows.Forms.TextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents txtTempLowLevel As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents tabOut As System.Windows.Forms.TabPage
+    Friend WithEvents cboDisplay2Channel As System.Windows.Forms.ComboBox
+    Friend WithEvents cboDisplay1Channel As System.Windows.Forms.ComboBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents cboBNCDefaultDigCh As System.Windows.Forms.ComboBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents cboBNC2DefAnaChannel As System.Windows.Forms.ComboBox
+    Friend WithEvents cboBNC1DefAnaChannel As System.Windows.Forms.ComboBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    ''' <summary>
+    ''' Renaming one of these fields means renaming it in every Handles clause that names it,
+    ''' otherwise the project stops compiling.
+    ''' </summary>
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents lbl16VAHighLevelmV As System.Windows.Forms.Label
+    Friend WithEvents lbl16VALowLevelmV As System.Windows.Forms.Label
+    Friend WithEvents lbl16VAAlarmEnterUnit As System.Windows.Forms.Label
+    Friend WithEvents lbl16VAAlarmLeaveTimeUnit As System.Windows.Forms.Label
+    Friend WithEvents txt16VAAlertLeaveTime As System.Windows.Forms.TextBox
+    Friend WithEvents lbl16VAAlarmLeaveTime As System.Windows.Forms.Label
+    Friend WithEvents txt16VAAlertEnter As System.Windows.Forms.TextBox
+    Friend WithEvents lbl16VAAlarmEnter As System.Windows.Forms.Label
+    Friend WithEvents txt16VAHysteresisLevel As System.Windows.Forms.TextBox
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents txt16VAHighLevel As System.Windows.Forms.TextBox
+    Friend WithEvents lbl16VAHighLevel As System.Windows.Forms.Label
+    Friend WithEvents txt16VALowLevel As System.Windows.Forms.TextBox
+    Friend WithEvents lbl16VALowLevel As System.Windows.Forms.Label
+    Friend WithEvents lbl16VBHighLevelmV As System.Windows.Forms.Label
+    Friend WithEvents lbl16VBLowLevelmV As System.Windows.Forms.Label
+    Friend WithEvents lbl16VBAlarmEnterUnit As System.Windows.Forms.Label
+    Friend WithEvents lbl16VBAlarmLeaveTimeUnit As System.Windows.Forms.Label
+    Friend WithEvents picRelay As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents grpVersion As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents tabDigitalChannels As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdDigChEdit As System.Windows.Forms.Button
+    Friend WithEvents lstDigChannels As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    ''' <summary>
+    ''' Inside this class the bare name Type binds to this column header field. Code here that means
+    ''' System.Type has to write the qualified name.
+    ''' </summary>
+    Friend WithEvents Type As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents cmdAnaChEdit As System.Windows.Forms.Button
+    Friend WithEvents lstAnaChannels As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colType As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colEU As System.Windows.Forms.ColumnHeader
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents cboSlotID As System.Windows.Forms.ComboBox
+    Friend WithEvents chkPowerAEnable As System.Windows.Forms.CheckBox
+    Friend WithEvents chkPowerBEnable As System.Windows.Forms.CheckBox
+    Friend WithEvents colAlertLow As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colAlertHigh As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colDangerLow As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colDangerHigh As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colPUlses As System.Windows.Forms.ColumnHeader
+#End Region
+
+
+End Class
