@@ -1,6 +1,7 @@
 Imports System.IO.Ports
 Imports System.Net.Sockets
 
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmIMxM
     Inherits System.Windows.Forms.Form
 
@@ -87,7 +88,42 @@ Partial Public Class frmIMxM
     Friend WithEvents colDangerLow As System.Windows.Forms.ColumnHeader
     Friend WithEvents colDangerHigh As System.Windows.Forms.ColumnHeader
     Friend WithEvents colPUlses As System.Windows.Forms.ColumnHeader
+    Friend WithEvents grpSystemLayout As System.Windows.Forms.GroupBox
+    Friend WithEvents picCPUIOSelected As System.Windows.Forms.PictureBox
+    Friend WithEvents picRelaySelected As System.Windows.Forms.PictureBox
+    Friend WithEvents picCPUIO1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picCPUIO2 As System.Windows.Forms.PictureBox
+    Friend WithEvents picCPUIO3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picCPUIO4 As System.Windows.Forms.PictureBox
+    Friend WithEvents picRelay1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Picrelay2 As System.Windows.Forms.PictureBox
+    Friend WithEvents picRelay3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picIMxM As System.Windows.Forms.PictureBox
+    Friend WithEvents colName As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Col2Name As System.Windows.Forms.ColumnHeader
 #End Region
 
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The configuration can only be for an installed IO board, so the slot list holds the ticked
+    ''' IO board slots, in slot order. The chosen slot stays chosen while its board is ticked.
+    ''' </summary>
+    Private Sub GroupBox11_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox11.Enter
+        Dim oSelectedSlot As Object = cboSlotID.SelectedItem
+        cboSlotID.Items.Clear()
+        For Each chkSlot As System.Windows.Forms.CheckBox In New System.Windows.Forms.CheckBox() {chkSlot1IO, chkSlot2IO, chkSlot3IO, chkSlot4IO}
+            If chkSlot.Checked Then cboSlotID.Items.Add(chkSlot.Text)
+        Next
+        cboSlotID.SelectedItem = oSelectedSlot
+    End Sub
+
+    Private Sub GroupBox9_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox9.Enter
+        If lstDigChannels.Items.Count > 0 AndAlso lstDigChannels.SelectedItems.Count = 0 Then
+            lstDigChannels.Items(0).Selected = True
+        End If
+    End Sub
 
 End Class

@@ -108,6 +108,7 @@ Partial Class frmIMxMAnaChannel
         '
         'cmdOK
         '
+        Me.cmdOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.cmdOK.Location = New System.Drawing.Point(502, 478)
         Me.cmdOK.Name = "cmdOK"
         Me.cmdOK.Size = New System.Drawing.Size(97, 26)
