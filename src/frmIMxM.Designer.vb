@@ -495,7 +495,7 @@ Partial Class frmIMxM
         'Label43
         '
         Me.Label43.AutoSize = True
-        Me.Label43.Location = New System.Drawing.Point(12, 31)
+        Me.Label43.Location = New System.Drawing.Point(12, 57)
         Me.Label43.Name = "Label43"
         Me.Label43.Size = New System.Drawing.Size(101, 13)
         Me.Label43.TabIndex = 111
@@ -504,7 +504,7 @@ Partial Class frmIMxM
         'Label23
         '
         Me.Label23.AutoSize = True
-        Me.Label23.Location = New System.Drawing.Point(12, 57)
+        Me.Label23.Location = New System.Drawing.Point(12, 31)
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(110, 13)
         Me.Label23.TabIndex = 110

@@ -21,6 +21,17 @@ Public Class frmIMxMTests
     End Sub
 
     <Fact>
+    Public Sub UserInformationBoxesStandBesideTheirLabels()
+        Using frm As New frmIMxM()
+            frm.Show()
+            Dim labelBeside = Function(box As TextBox) frm.grpVersion.Controls.OfType(Of Label)().
+                Single(Function(lbl) Math.Abs(lbl.Top - box.Top) < box.Height).Text
+            Assert.Equal("Configuration Version:", labelBeside(frm.txtCustConfigVersion))
+            Assert.Equal("Configuration Label:", labelBeside(frm.txtProjectString))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CloseButtonClosesTheWindow()
         Dim frm As New frmIMxM()
         frm.Show()
