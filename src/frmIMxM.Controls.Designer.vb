@@ -1,5 +1,4 @@
 Partial Class frmIMxM
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents tabAnalogueChannels As System.Windows.Forms.TabPage

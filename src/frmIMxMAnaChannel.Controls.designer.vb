@@ -1,5 +1,4 @@
 Partial Class frmIMxMAnaChannel
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents cmdOK As System.Windows.Forms.Button
     Friend WithEvents cmdCancel As System.Windows.Forms.Button
