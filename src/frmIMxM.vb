@@ -1,6 +1,3 @@
-Imports System.IO.Ports
-Imports System.Net.Sockets
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class frmIMxM
     Inherits System.Windows.Forms.Form
