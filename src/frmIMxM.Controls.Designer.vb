@@ -51,7 +51,7 @@ Partial Class frmIMxM
     Friend WithEvents cboStopBits2 As System.Windows.Forms.ComboBox
     Friend WithEvents Label33 As System.Windows.Forms.Label
     Friend WithEvents cboStopBits1 As System.Windows.Forms.ComboBox
-    Friend WithEvents ClmnHeader8 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader8 As System.Windows.Forms.ColumnHeader
     Friend WithEvents tabPower As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents txt16VBAlertLeaveTime As System.Windows.Forms.TextBox

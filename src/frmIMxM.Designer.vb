@@ -8,7 +8,7 @@ Partial Class frmIMxM
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmIMxM))
         Me.TabControl1 = New System.Windows.Forms.TabControl()
-        Me.picRelay = New System.Windows.Forms.TabPage()
+        Me.tabGeneral = New System.Windows.Forms.TabPage()
         Me.grpSystemLayout = New System.Windows.Forms.GroupBox()
         Me.picCPUIOSelected = New System.Windows.Forms.PictureBox()
         Me.picRelaySelected = New System.Windows.Forms.PictureBox()
@@ -60,9 +60,9 @@ Partial Class frmIMxM
         Me.cmdDigChEdit = New System.Windows.Forms.Button()
         Me.lstDigChannels = New System.Windows.Forms.ListView()
         Me.ColumnHeader3 = New System.Windows.Forms.ColumnHeader()
-        Me.Type = New System.Windows.Forms.ColumnHeader()
+        Me.Col2Type = New System.Windows.Forms.ColumnHeader()
         Me.Col2Name = New System.Windows.Forms.ColumnHeader()
-        Me.colPUlses = New System.Windows.Forms.ColumnHeader()
+        Me.colPulses = New System.Windows.Forms.ColumnHeader()
         Me.TabPage2 = New System.Windows.Forms.TabPage()
         Me.grpRelays = New System.Windows.Forms.GroupBox()
         Me.cmdEditRelay = New System.Windows.Forms.Button()
@@ -72,7 +72,7 @@ Partial Class frmIMxM
         Me.ColumnHeader5 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader6 = New System.Windows.Forms.ColumnHeader()
         Me.ColumnHeader7 = New System.Windows.Forms.ColumnHeader()
-        Me.ClmnHeader8 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader8 = New System.Windows.Forms.ColumnHeader()
         Me.TabPage3 = New System.Windows.Forms.TabPage()
         Me.GroupBox5 = New System.Windows.Forms.GroupBox()
         Me.Label34 = New System.Windows.Forms.Label()
@@ -154,7 +154,7 @@ Partial Class frmIMxM
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.TabControl1.SuspendLayout()
-        Me.picRelay.SuspendLayout()
+        Me.tabGeneral.SuspendLayout()
         Me.grpSystemLayout.SuspendLayout()
         CType(Me.picCPUIOSelected, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picRelaySelected, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -190,7 +190,7 @@ Partial Class frmIMxM
         '
         'TabControl1
         '
-        Me.TabControl1.Controls.Add(Me.picRelay)
+        Me.TabControl1.Controls.Add(Me.tabGeneral)
         Me.TabControl1.Controls.Add(Me.tabAnalogueChannels)
         Me.TabControl1.Controls.Add(Me.tabDigitalChannels)
         Me.TabControl1.Controls.Add(Me.TabPage2)
@@ -204,24 +204,24 @@ Partial Class frmIMxM
         Me.TabControl1.Size = New System.Drawing.Size(795, 510)
         Me.TabControl1.TabIndex = 0
         '
-        'picRelay
+        'tabGeneral
         '
-        Me.picRelay.Controls.Add(Me.grpSystemLayout)
-        Me.picRelay.Controls.Add(Me.GroupBox11)
-        Me.picRelay.Controls.Add(Me.GroupBox2)
-        Me.picRelay.Controls.Add(Me.grpVersion)
-        Me.picRelay.Controls.Add(Me.cboUnitID)
-        Me.picRelay.Controls.Add(Me.chkSlot4CM)
-        Me.picRelay.Controls.Add(Me.lblIMxUnitID)
-        Me.picRelay.Controls.Add(Me.chkSlot3CM)
-        Me.picRelay.Controls.Add(Me.chkSlot2CM)
-        Me.picRelay.Controls.Add(Me.chkSlot1CM)
-        Me.picRelay.Location = New System.Drawing.Point(4, 22)
-        Me.picRelay.Name = "picRelay"
-        Me.picRelay.Size = New System.Drawing.Size(787, 484)
-        Me.picRelay.TabIndex = 6
-        Me.picRelay.Text = "General"
-        Me.picRelay.UseVisualStyleBackColor = True
+        Me.tabGeneral.Controls.Add(Me.grpSystemLayout)
+        Me.tabGeneral.Controls.Add(Me.GroupBox11)
+        Me.tabGeneral.Controls.Add(Me.GroupBox2)
+        Me.tabGeneral.Controls.Add(Me.grpVersion)
+        Me.tabGeneral.Controls.Add(Me.cboUnitID)
+        Me.tabGeneral.Controls.Add(Me.chkSlot4CM)
+        Me.tabGeneral.Controls.Add(Me.lblIMxUnitID)
+        Me.tabGeneral.Controls.Add(Me.chkSlot3CM)
+        Me.tabGeneral.Controls.Add(Me.chkSlot2CM)
+        Me.tabGeneral.Controls.Add(Me.chkSlot1CM)
+        Me.tabGeneral.Location = New System.Drawing.Point(4, 22)
+        Me.tabGeneral.Name = "tabGeneral"
+        Me.tabGeneral.Size = New System.Drawing.Size(787, 484)
+        Me.tabGeneral.TabIndex = 6
+        Me.tabGeneral.Text = "General"
+        Me.tabGeneral.UseVisualStyleBackColor = True
         '
         'grpSystemLayout
         '
@@ -689,7 +689,7 @@ Partial Class frmIMxM
         '
         'lstDigChannels
         '
-        Me.lstDigChannels.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader3, Me.Type, Me.Col2Name, Me.colPUlses})
+        Me.lstDigChannels.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader3, Me.Col2Type, Me.Col2Name, Me.colPulses})
         Me.lstDigChannels.FullRowSelect = True
         Me.lstDigChannels.HideSelection = False
         Me.lstDigChannels.Location = New System.Drawing.Point(18, 19)
@@ -704,20 +704,20 @@ Partial Class frmIMxM
         Me.ColumnHeader3.Text = "No."
         Me.ColumnHeader3.Width = 41
         '
-        'Type
+        'Col2Type
         '
-        Me.Type.Text = "Type"
-        Me.Type.Width = 176
+        Me.Col2Type.Text = "Type"
+        Me.Col2Type.Width = 176
         '
         'Col2Name
         '
         Me.Col2Name.Text = "Name"
         Me.Col2Name.Width = 171
         '
-        'colPUlses
+        'colPulses
         '
-        Me.colPUlses.Text = "Pulses per rev."
-        Me.colPUlses.Width = 88
+        Me.colPulses.Text = "Pulses per rev."
+        Me.colPulses.Width = 88
         '
         'TabPage2
         '
@@ -752,7 +752,7 @@ Partial Class frmIMxM
         '
         'lvRelays
         '
-        Me.lvRelays.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader2, Me.ColumnHeader4, Me.ColumnHeader5, Me.ColumnHeader6, Me.ColumnHeader7, Me.ClmnHeader8})
+        Me.lvRelays.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader2, Me.ColumnHeader4, Me.ColumnHeader5, Me.ColumnHeader6, Me.ColumnHeader7, Me.ColumnHeader8})
         Me.lvRelays.FullRowSelect = True
         Me.lvRelays.HideSelection = False
         Me.lvRelays.Location = New System.Drawing.Point(18, 19)
@@ -787,10 +787,10 @@ Partial Class frmIMxM
         Me.ColumnHeader7.Text = "Normally Energized"
         Me.ColumnHeader7.Width = 156
         '
-        'ClmnHeader8
+        'ColumnHeader8
         '
-        Me.ClmnHeader8.Text = "Type"
-        Me.ClmnHeader8.Width = 161
+        Me.ColumnHeader8.Text = "Type"
+        Me.ColumnHeader8.Width = 161
         '
         'TabPage3
         '
@@ -1605,8 +1605,8 @@ Partial Class frmIMxM
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "IMxM"
         Me.TabControl1.ResumeLayout(False)
-        Me.picRelay.ResumeLayout(False)
-        Me.picRelay.PerformLayout()
+        Me.tabGeneral.ResumeLayout(False)
+        Me.tabGeneral.PerformLayout()
         Me.grpSystemLayout.ResumeLayout(False)
         CType(Me.picCPUIOSelected, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.picRelaySelected, System.ComponentModel.ISupportInitialize).EndInit()

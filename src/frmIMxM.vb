@@ -55,7 +55,7 @@ Partial Public Class frmIMxM
     Friend WithEvents lbl16VBLowLevelmV As System.Windows.Forms.Label
     Friend WithEvents lbl16VBAlarmEnterUnit As System.Windows.Forms.Label
     Friend WithEvents lbl16VBAlarmLeaveTimeUnit As System.Windows.Forms.Label
-    Friend WithEvents picRelay As System.Windows.Forms.TabPage
+    Friend WithEvents tabGeneral As System.Windows.Forms.TabPage
     Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents grpVersion As System.Windows.Forms.GroupBox
@@ -65,11 +65,7 @@ Partial Public Class frmIMxM
     Friend WithEvents cmdDigChEdit As System.Windows.Forms.Button
     Friend WithEvents lstDigChannels As System.Windows.Forms.ListView
     Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
-    ''' <summary>
-    ''' Inside this class the bare name Type binds to this column header field. Code here that means
-    ''' System.Type has to write the qualified name.
-    ''' </summary>
-    Friend WithEvents Type As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Col2Type As System.Windows.Forms.ColumnHeader
     Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
     Friend WithEvents cmdAnaChEdit As System.Windows.Forms.Button
     Friend WithEvents lstAnaChannels As System.Windows.Forms.ListView
@@ -84,7 +80,7 @@ Partial Public Class frmIMxM
     Friend WithEvents colAlertHigh As System.Windows.Forms.ColumnHeader
     Friend WithEvents colDangerLow As System.Windows.Forms.ColumnHeader
     Friend WithEvents colDangerHigh As System.Windows.Forms.ColumnHeader
-    Friend WithEvents colPUlses As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colPulses As System.Windows.Forms.ColumnHeader
     Friend WithEvents grpSystemLayout As System.Windows.Forms.GroupBox
     Friend WithEvents picCPUIOSelected As System.Windows.Forms.PictureBox
     Friend WithEvents picRelaySelected As System.Windows.Forms.PictureBox

@@ -36,7 +36,7 @@ Partial Class frmIMxMAnaChannel
     Friend WithEvents chkCFLatching As System.Windows.Forms.CheckBox
     Friend WithEvents Label20 As System.Windows.Forms.Label
     Friend WithEvents lblAlertHighUnit As System.Windows.Forms.Label
-    Friend WithEvents lblAlertLowAUnit As System.Windows.Forms.Label
+    Friend WithEvents lblAlertLowUnit As System.Windows.Forms.Label
     Friend WithEvents lblDangerHighLevelUnit As System.Windows.Forms.Label
     Friend WithEvents lblDangerLowLevelUnit As System.Windows.Forms.Label
     Friend WithEvents lblMinScaleUnit As System.Windows.Forms.Label

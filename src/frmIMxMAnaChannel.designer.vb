@@ -27,7 +27,7 @@ Partial Class frmIMxMAnaChannel
         Me.cboChannelType = New System.Windows.Forms.ComboBox()
         Me.lblCombinationCalc = New System.Windows.Forms.Label()
         Me.grpSensitivity = New System.Windows.Forms.GroupBox()
-        Me.lblSensititiyUnit = New System.Windows.Forms.Label()
+        Me.lblSensitivityUnit = New System.Windows.Forms.Label()
         Me.lblCrossOverVal = New System.Windows.Forms.Label()
         Me.txtCrossOver = New System.Windows.Forms.TextBox()
         Me.lblCrossOver = New System.Windows.Forms.Label()
@@ -63,7 +63,7 @@ Partial Class frmIMxMAnaChannel
         Me.lblTripMultFactorAlert = New System.Windows.Forms.Label()
         Me.Label14 = New System.Windows.Forms.Label()
         Me.lblAlertHighUnit = New System.Windows.Forms.Label()
-        Me.lblAlertLowAUnit = New System.Windows.Forms.Label()
+        Me.lblAlertLowUnit = New System.Windows.Forms.Label()
         Me.txtAlertHysteresis = New System.Windows.Forms.TextBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.txtAlertLeaveTime = New System.Windows.Forms.TextBox()
@@ -76,7 +76,7 @@ Partial Class frmIMxMAnaChannel
         Me.txtAlertHigh = New System.Windows.Forms.TextBox()
         Me.cboCombinationCalc = New System.Windows.Forms.ComboBox()
         Me.grpDanger = New System.Windows.Forms.GroupBox()
-        Me.lblDangerHysterisisUnit = New System.Windows.Forms.Label()
+        Me.lblDangerHysteresisUnit = New System.Windows.Forms.Label()
         Me.Label7 = New System.Windows.Forms.Label()
         Me.txtTripMultFactorDanger = New System.Windows.Forms.TextBox()
         Me.lblTripMultFactorDanger = New System.Windows.Forms.Label()
@@ -318,7 +318,7 @@ Partial Class frmIMxMAnaChannel
         '
         'grpSensitivity
         '
-        Me.grpSensitivity.Controls.Add(Me.lblSensititiyUnit)
+        Me.grpSensitivity.Controls.Add(Me.lblSensitivityUnit)
         Me.grpSensitivity.Controls.Add(Me.lblCrossOverVal)
         Me.grpSensitivity.Controls.Add(Me.txtCrossOver)
         Me.grpSensitivity.Controls.Add(Me.lblCrossOver)
@@ -334,14 +334,14 @@ Partial Class frmIMxMAnaChannel
         Me.grpSensitivity.TabStop = False
         Me.grpSensitivity.Text = "Sensor settings"
         '
-        'lblSensititiyUnit
+        'lblSensitivityUnit
         '
-        Me.lblSensititiyUnit.AutoSize = True
-        Me.lblSensititiyUnit.Location = New System.Drawing.Point(121, 23)
-        Me.lblSensititiyUnit.Name = "lblSensititiyUnit"
-        Me.lblSensititiyUnit.Size = New System.Drawing.Size(13, 13)
-        Me.lblSensititiyUnit.TabIndex = 86
-        Me.lblSensititiyUnit.Text = "[]"
+        Me.lblSensitivityUnit.AutoSize = True
+        Me.lblSensitivityUnit.Location = New System.Drawing.Point(121, 23)
+        Me.lblSensitivityUnit.Name = "lblSensitivityUnit"
+        Me.lblSensitivityUnit.Size = New System.Drawing.Size(13, 13)
+        Me.lblSensitivityUnit.TabIndex = 86
+        Me.lblSensitivityUnit.Text = "[]"
         '
         'lblCrossOverVal
         '
@@ -613,7 +613,7 @@ Partial Class frmIMxMAnaChannel
         Me.grpAlertSettings.Controls.Add(Me.lblTripMultFactorAlert)
         Me.grpAlertSettings.Controls.Add(Me.Label14)
         Me.grpAlertSettings.Controls.Add(Me.lblAlertHighUnit)
-        Me.grpAlertSettings.Controls.Add(Me.lblAlertLowAUnit)
+        Me.grpAlertSettings.Controls.Add(Me.lblAlertLowUnit)
         Me.grpAlertSettings.Controls.Add(Me.txtAlertHysteresis)
         Me.grpAlertSettings.Controls.Add(Me.Label3)
         Me.grpAlertSettings.Controls.Add(Me.txtAlertLeaveTime)
@@ -683,14 +683,14 @@ Partial Class frmIMxMAnaChannel
         Me.lblAlertHighUnit.TabIndex = 75
         Me.lblAlertHighUnit.Text = "[]"
         '
-        'lblAlertLowAUnit
+        'lblAlertLowUnit
         '
-        Me.lblAlertLowAUnit.AutoSize = True
-        Me.lblAlertLowAUnit.Location = New System.Drawing.Point(153, 22)
-        Me.lblAlertLowAUnit.Name = "lblAlertLowAUnit"
-        Me.lblAlertLowAUnit.Size = New System.Drawing.Size(13, 13)
-        Me.lblAlertLowAUnit.TabIndex = 74
-        Me.lblAlertLowAUnit.Text = "[]"
+        Me.lblAlertLowUnit.AutoSize = True
+        Me.lblAlertLowUnit.Location = New System.Drawing.Point(153, 22)
+        Me.lblAlertLowUnit.Name = "lblAlertLowUnit"
+        Me.lblAlertLowUnit.Size = New System.Drawing.Size(13, 13)
+        Me.lblAlertLowUnit.TabIndex = 74
+        Me.lblAlertLowUnit.Text = "[]"
         '
         'txtAlertHysteresis
         '
@@ -784,7 +784,7 @@ Partial Class frmIMxMAnaChannel
         '
         'grpDanger
         '
-        Me.grpDanger.Controls.Add(Me.lblDangerHysterisisUnit)
+        Me.grpDanger.Controls.Add(Me.lblDangerHysteresisUnit)
         Me.grpDanger.Controls.Add(Me.Label7)
         Me.grpDanger.Controls.Add(Me.txtTripMultFactorDanger)
         Me.grpDanger.Controls.Add(Me.lblTripMultFactorDanger)
@@ -808,14 +808,14 @@ Partial Class frmIMxMAnaChannel
         Me.grpDanger.TabStop = False
         Me.grpDanger.Text = "Danger settings"
         '
-        'lblDangerHysterisisUnit
+        'lblDangerHysteresisUnit
         '
-        Me.lblDangerHysterisisUnit.AutoSize = True
-        Me.lblDangerHysterisisUnit.Location = New System.Drawing.Point(545, 52)
-        Me.lblDangerHysterisisUnit.Name = "lblDangerHysterisisUnit"
-        Me.lblDangerHysterisisUnit.Size = New System.Drawing.Size(13, 13)
-        Me.lblDangerHysterisisUnit.TabIndex = 82
-        Me.lblDangerHysterisisUnit.Text = "[]"
+        Me.lblDangerHysteresisUnit.AutoSize = True
+        Me.lblDangerHysteresisUnit.Location = New System.Drawing.Point(545, 52)
+        Me.lblDangerHysteresisUnit.Name = "lblDangerHysteresisUnit"
+        Me.lblDangerHysteresisUnit.Size = New System.Drawing.Size(13, 13)
+        Me.lblDangerHysteresisUnit.TabIndex = 82
+        Me.lblDangerHysteresisUnit.Text = "[]"
         '
         'Label7
         '

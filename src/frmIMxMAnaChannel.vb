@@ -13,7 +13,7 @@ Partial Public Class frmIMxMAnaChannel
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents chkInvertProbeDirection As System.Windows.Forms.CheckBox
     Friend WithEvents lblAlertHysteresisUnit As System.Windows.Forms.Label
-    Friend WithEvents lblDangerHysterisisUnit As System.Windows.Forms.Label
+    Friend WithEvents lblDangerHysteresisUnit As System.Windows.Forms.Label
     Friend WithEvents txtName As System.Windows.Forms.TextBox
     Friend WithEvents lblName As System.Windows.Forms.Label
     Friend WithEvents lblCrossOverVal As System.Windows.Forms.Label
@@ -27,7 +27,7 @@ Partial Public Class frmIMxMAnaChannel
     ''' </summary>
     Friend WithEvents rbInactive As System.Windows.Forms.RadioButton
     Friend WithEvents rbActive As System.Windows.Forms.RadioButton
-    Friend WithEvents lblSensititiyUnit As System.Windows.Forms.Label
+    Friend WithEvents lblSensitivityUnit As System.Windows.Forms.Label
 
     Private m_Channel As IMxMAnaProtChannel
     ''' <summary>
