@@ -20,7 +20,7 @@ Partial Class frmIMxM
         Me.Picrelay2 = New System.Windows.Forms.PictureBox()
         Me.picRelay1 = New System.Windows.Forms.PictureBox()
         Me.picIMxM = New System.Windows.Forms.PictureBox()
-        Me.GroupBox11 = New System.Windows.Forms.GroupBox()
+        Me.grpSlotID = New System.Windows.Forms.GroupBox()
         Me.cboSlotID = New System.Windows.Forms.ComboBox()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.GroupBox8 = New System.Windows.Forms.GroupBox()
@@ -56,7 +56,7 @@ Partial Class frmIMxM
         Me.colDangerLow = New System.Windows.Forms.ColumnHeader()
         Me.colDangerHigh = New System.Windows.Forms.ColumnHeader()
         Me.tabDigitalChannels = New System.Windows.Forms.TabPage()
-        Me.GroupBox9 = New System.Windows.Forms.GroupBox()
+        Me.grpDigChannels = New System.Windows.Forms.GroupBox()
         Me.cmdDigChEdit = New System.Windows.Forms.Button()
         Me.lstDigChannels = New System.Windows.Forms.ListView()
         Me.ColumnHeader3 = New System.Windows.Forms.ColumnHeader()
@@ -152,7 +152,7 @@ Partial Class frmIMxM
         Me.cboBNC1DefAnaChannel = New System.Windows.Forms.ComboBox()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.cmdClose = New System.Windows.Forms.Button()
         Me.TabControl1.SuspendLayout()
         Me.tabGeneral.SuspendLayout()
         Me.grpSystemLayout.SuspendLayout()
@@ -166,7 +166,7 @@ Partial Class frmIMxM
         CType(Me.Picrelay2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picRelay1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.picIMxM, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.GroupBox11.SuspendLayout()
+        Me.grpSlotID.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox8.SuspendLayout()
         Me.GroupBox7.SuspendLayout()
@@ -174,7 +174,7 @@ Partial Class frmIMxM
         Me.tabAnalogueChannels.SuspendLayout()
         Me.GroupBox10.SuspendLayout()
         Me.tabDigitalChannels.SuspendLayout()
-        Me.GroupBox9.SuspendLayout()
+        Me.grpDigChannels.SuspendLayout()
         Me.TabPage2.SuspendLayout()
         Me.grpRelays.SuspendLayout()
         Me.TabPage3.SuspendLayout()
@@ -207,7 +207,7 @@ Partial Class frmIMxM
         'tabGeneral
         '
         Me.tabGeneral.Controls.Add(Me.grpSystemLayout)
-        Me.tabGeneral.Controls.Add(Me.GroupBox11)
+        Me.tabGeneral.Controls.Add(Me.grpSlotID)
         Me.tabGeneral.Controls.Add(Me.GroupBox2)
         Me.tabGeneral.Controls.Add(Me.grpVersion)
         Me.tabGeneral.Controls.Add(Me.cboUnitID)
@@ -335,15 +335,15 @@ Partial Class frmIMxM
         Me.picIMxM.TabIndex = 0
         Me.picIMxM.TabStop = False
         '
-        'GroupBox11
+        'grpSlotID
         '
-        Me.GroupBox11.Controls.Add(Me.cboSlotID)
-        Me.GroupBox11.Location = New System.Drawing.Point(8, 172)
-        Me.GroupBox11.Name = "GroupBox11"
-        Me.GroupBox11.Size = New System.Drawing.Size(265, 49)
-        Me.GroupBox11.TabIndex = 2
-        Me.GroupBox11.TabStop = False
-        Me.GroupBox11.Text = "This configuration is for"
+        Me.grpSlotID.Controls.Add(Me.cboSlotID)
+        Me.grpSlotID.Location = New System.Drawing.Point(8, 172)
+        Me.grpSlotID.Name = "grpSlotID"
+        Me.grpSlotID.Size = New System.Drawing.Size(265, 49)
+        Me.grpSlotID.TabIndex = 2
+        Me.grpSlotID.TabStop = False
+        Me.grpSlotID.Text = "This configuration is for"
         '
         'cboSlotID
         '
@@ -659,7 +659,7 @@ Partial Class frmIMxM
         '
         'tabDigitalChannels
         '
-        Me.tabDigitalChannels.Controls.Add(Me.GroupBox9)
+        Me.tabDigitalChannels.Controls.Add(Me.grpDigChannels)
         Me.tabDigitalChannels.Location = New System.Drawing.Point(4, 22)
         Me.tabDigitalChannels.Name = "tabDigitalChannels"
         Me.tabDigitalChannels.Size = New System.Drawing.Size(787, 484)
@@ -667,16 +667,16 @@ Partial Class frmIMxM
         Me.tabDigitalChannels.Text = "Digital channels"
         Me.tabDigitalChannels.UseVisualStyleBackColor = True
         '
-        'GroupBox9
+        'grpDigChannels
         '
-        Me.GroupBox9.Controls.Add(Me.cmdDigChEdit)
-        Me.GroupBox9.Controls.Add(Me.lstDigChannels)
-        Me.GroupBox9.Location = New System.Drawing.Point(6, 6)
-        Me.GroupBox9.Name = "GroupBox9"
-        Me.GroupBox9.Size = New System.Drawing.Size(768, 466)
-        Me.GroupBox9.TabIndex = 0
-        Me.GroupBox9.TabStop = False
-        Me.GroupBox9.Text = "Digital channels"
+        Me.grpDigChannels.Controls.Add(Me.cmdDigChEdit)
+        Me.grpDigChannels.Controls.Add(Me.lstDigChannels)
+        Me.grpDigChannels.Location = New System.Drawing.Point(6, 6)
+        Me.grpDigChannels.Name = "grpDigChannels"
+        Me.grpDigChannels.Size = New System.Drawing.Size(768, 466)
+        Me.grpDigChannels.TabIndex = 0
+        Me.grpDigChannels.TabStop = False
+        Me.grpDigChannels.Text = "Digital channels"
         '
         'cmdDigChEdit
         '
@@ -1580,22 +1580,22 @@ Partial Class frmIMxM
         Me.Label2.TabIndex = 92
         Me.Label2.Text = "BNC1 Default Output Ana channel:"
         '
-        'Button1
+        'cmdClose
         '
-        Me.Button1.CausesValidation = False
-        Me.Button1.Location = New System.Drawing.Point(704, 522)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(97, 26)
-        Me.Button1.TabIndex = 130
-        Me.Button1.Text = "Close"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.cmdClose.CausesValidation = False
+        Me.cmdClose.Location = New System.Drawing.Point(704, 522)
+        Me.cmdClose.Name = "cmdClose"
+        Me.cmdClose.Size = New System.Drawing.Size(97, 26)
+        Me.cmdClose.TabIndex = 130
+        Me.cmdClose.Text = "Close"
+        Me.cmdClose.UseVisualStyleBackColor = True
         '
         'frmIMxM
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(809, 555)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.cmdClose)
         Me.Controls.Add(Me.TabControl1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -1618,7 +1618,7 @@ Partial Class frmIMxM
         CType(Me.Picrelay2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.picRelay1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.picIMxM, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.GroupBox11.ResumeLayout(False)
+        Me.grpSlotID.ResumeLayout(False)
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox8.ResumeLayout(False)
         Me.GroupBox8.PerformLayout()
@@ -1629,7 +1629,7 @@ Partial Class frmIMxM
         Me.tabAnalogueChannels.ResumeLayout(False)
         Me.GroupBox10.ResumeLayout(False)
         Me.tabDigitalChannels.ResumeLayout(False)
-        Me.GroupBox9.ResumeLayout(False)
+        Me.grpDigChannels.ResumeLayout(False)
         Me.TabPage2.ResumeLayout(False)
         Me.grpRelays.ResumeLayout(False)
         Me.TabPage3.ResumeLayout(False)

@@ -35,7 +35,7 @@ Partial Public Class frmIMxM
     ''' Renaming one of these fields means renaming it in every Handles clause that names it,
     ''' otherwise the project stops compiling.
     ''' </summary>
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents cmdClose As System.Windows.Forms.Button
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents lbl16VAHighLevelmV As System.Windows.Forms.Label
     Friend WithEvents lbl16VALowLevelmV As System.Windows.Forms.Label
@@ -61,7 +61,7 @@ Partial Public Class frmIMxM
     Friend WithEvents grpVersion As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
     Friend WithEvents tabDigitalChannels As System.Windows.Forms.TabPage
-    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents grpDigChannels As System.Windows.Forms.GroupBox
     Friend WithEvents cmdDigChEdit As System.Windows.Forms.Button
     Friend WithEvents lstDigChannels As System.Windows.Forms.ListView
     Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
@@ -72,7 +72,7 @@ Partial Public Class frmIMxM
     Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
     Friend WithEvents colType As System.Windows.Forms.ColumnHeader
     Friend WithEvents colEU As System.Windows.Forms.ColumnHeader
-    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents grpSlotID As System.Windows.Forms.GroupBox
     Friend WithEvents cboSlotID As System.Windows.Forms.ComboBox
     Friend WithEvents chkPowerAEnable As System.Windows.Forms.CheckBox
     Friend WithEvents chkPowerBEnable As System.Windows.Forms.CheckBox
@@ -96,7 +96,7 @@ Partial Public Class frmIMxM
     Friend WithEvents Col2Name As System.Windows.Forms.ColumnHeader
 #End Region
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
         Me.Close()
     End Sub
 
@@ -104,7 +104,7 @@ Partial Public Class frmIMxM
     ''' The configuration can only be for an installed IO board, so the slot list holds the ticked
     ''' IO board slots, in slot order. The chosen slot stays chosen while its board is ticked.
     ''' </summary>
-    Private Sub GroupBox11_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox11.Enter
+    Private Sub grpSlotID_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grpSlotID.Enter
         Dim oSelectedSlot As Object = cboSlotID.SelectedItem
         cboSlotID.Items.Clear()
         For Each chkSlot As System.Windows.Forms.CheckBox In New System.Windows.Forms.CheckBox() {chkSlot1IO, chkSlot2IO, chkSlot3IO, chkSlot4IO}
@@ -113,7 +113,7 @@ Partial Public Class frmIMxM
         cboSlotID.SelectedItem = oSelectedSlot
     End Sub
 
-    Private Sub GroupBox9_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox9.Enter
+    Private Sub grpDigChannels_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles grpDigChannels.Enter
         If lstDigChannels.Items.Count > 0 AndAlso lstDigChannels.SelectedItems.Count = 0 Then
             lstDigChannels.Items(0).Selected = True
         End If

@@ -35,11 +35,11 @@ Public Class frmIMxMTests
     Public Sub CloseButtonClosesTheWindow()
         Dim frm As New frmIMxM()
         frm.Show()
-        frm.Button1.PerformClick()
+        frm.cmdClose.PerformClick()
         Assert.True(frm.IsDisposed)
     End Sub
 
-    ''' <summary>Moves the focus out of GroupBox11 and back in, which raises its Enter event.</summary>
+    ''' <summary>Moves the focus out of grpSlotID and back in, which raises its Enter event.</summary>
     Private Shared Function SlotsOnEnter(frm As frmIMxM) As String()
         frm.chkSlot1IO.Focus()
         frm.cboSlotID.Focus()
@@ -71,12 +71,12 @@ Public Class frmIMxMTests
             frm.TabControl1.SelectedTab = frm.tabDigitalChannels
             frm.lstDigChannels.Focus()
             frm.lstDigChannels.Items.AddRange({New ListViewItem("1"), New ListViewItem("2")})
-            frm.Button1.Focus()
+            frm.cmdClose.Focus()
             frm.lstDigChannels.Focus()
             Assert.Equal({0}, frm.lstDigChannels.SelectedIndices.Cast(Of Integer)())
             frm.lstDigChannels.Items(0).Selected = False
             frm.lstDigChannels.Items(1).Selected = True
-            frm.Button1.Focus()
+            frm.cmdClose.Focus()
             frm.lstDigChannels.Focus()
             Assert.Equal({1}, frm.lstDigChannels.SelectedIndices.Cast(Of Integer)())
         End Using
