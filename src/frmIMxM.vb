@@ -4,12 +4,6 @@ Partial Public Class frmIMxM
 
 #Region "Form Controls"
 
-    ''' <summary>
-    ''' Each control is a Friend WithEvents field. A method can therefore subscribe to its events
-    ''' with a Handles clause. Assigning a different control to the field unhooks those handlers
-    ''' from the old control and hooks them to the new one. Setting the field to Nothing leaves the
-    ''' handlers attached to no control.
-    ''' </summary>
     Friend WithEvents txtTempAlertLeaveTime As System.Windows.Forms.TextBox
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents txtTempAlertEnterTime As System.Windows.Forms.TextBox
@@ -31,10 +25,6 @@ Partial Public Class frmIMxM
     Friend WithEvents cboBNC1DefAnaChannel As System.Windows.Forms.ComboBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Renaming one of these fields means renaming it in every Handles clause that names it,
-    ''' otherwise the project stops compiling.
-    ''' </summary>
     Friend WithEvents cmdClose As System.Windows.Forms.Button
     Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents lbl16VAHighLevelmV As System.Windows.Forms.Label
